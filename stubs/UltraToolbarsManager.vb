@@ -85,8 +85,7 @@ Namespace Infragistics.Win.UltraWinToolbars
                 AddHandler value.HandleCreated, Sub() value.PerformLayout()
                 If (TypeOf value Is Form) Then
                     AddHandler DirectCast(value, Form).MdiChildActivate, AddressOf Me.Container_MdiChildActivate
-                    AddHandler DirectCast(value, Form).Activated, AddressOf Me.Container_ActivatedOrClosed
-                    AddHandler DirectCast(value, Form).FormClosed, AddressOf Me.Container_ActivatedOrClosed
+                    AddHandler value.ControlAdded, Sub(sender, e) If (TypeOf e.Control Is MdiClient) Then AddHandler e.Control.Layout, AddressOf Me.MdiClient_Layout
                 End If
             End Set
         End Property
@@ -140,17 +139,14 @@ Namespace Infragistics.Win.UltraWinToolbars
             Me.DockAreas.ForEach(Sub(area) area.ShowRibbon())
         End Sub
 
-        ' Mono activates an MDI child clicked on one of its controls, and the next child when one closes,
-        ' without raising the parent's MdiChildActivate as Windows does. Once the activation is done, the
-        ' child's manager raises it where the parent's manager has not followed.
-        Private Sub Container_ActivatedOrClosed(ByVal sender As Object, ByVal e As EventArgs)
-            Dim parent = DirectCast(sender, Form).MdiParent
-            If (parent Is Nothing) Then
-                Return
-            End If
+        ' Mono activates an MDI child clicked on one of its controls or on its caption, and the next child when
+        ' one closes, without raising MdiChildActivate as Windows does, nor always the child's Activated. It
+        ' lays out the MDI area each time, as it brings that child to the front or takes the closed one out.
+        ' Once the activation is done, the manager raises MdiChildActivate where it has not followed.
+        Private Sub MdiClient_Layout(ByVal sender As Object, ByVal e As LayoutEventArgs)
+            Dim parent = DirectCast(Me.dockWithin, Form)
             parent.BeginInvoke(Sub()
-                                   Dim parentManager = FindManager(parent)
-                                   If (Not parentManager Is Nothing AndAlso Not parentManager.activeChild Is FindManager(parent.ActiveMdiChild)) Then
+                                   If (Not Me.activeChild Is FindManager(parent.ActiveMdiChild)) Then
                                        GetType(Form).GetMethod("OnMdiChildActivate", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(parent, New Object() {EventArgs.Empty})
                                    End If
                                End Sub)

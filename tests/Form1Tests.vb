@@ -46,10 +46,17 @@ Public Class Form1Tests
     Public Sub Merge_ClickingIntoAChildTBMFormSelectsItsTab_ClosingItTakesTheTabOut()
         Using ui As New Ui
             Dim tbm = ui.Children(Of ChildTBMForm)()(0)
-            ui.Children(Of EmptyForm)()(0).Activate()
-            ui.Click(tbm._UserControlTestForm_Toolbars_Dock_Area_Top.Controls.OfType(Of ToolStrip)().Single())
+            Dim empty = ui.Children(Of EmptyForm)()(0)
+            Dim ribbon = tbm._UserControlTestForm_Toolbars_Dock_Area_Top.Controls.OfType(Of ToolStrip)().Single()
+            empty.Activate()
+            ui.Click(ribbon)
             Assert.True(ui.Pump(Function() ui.SelectedKey = "ThisJob"))
             Assert.Same(tbm, ui.Form.ActiveMdiChild)
+
+            ui.Click(empty)
+            Assert.True(ui.Pump(Function() ui.Form.tbrMain.Ribbon.Tabs.Count = 9))
+            ui.Click(ribbon)
+            Assert.True(ui.Pump(Function() ui.SelectedKey = "ThisJob"))
 
             tbm.Close()
             Assert.True(ui.Pump(Function() ui.Form.tbrMain.Ribbon.Tabs.Count = 9))

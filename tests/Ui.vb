@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Shows Form1 as the program does, reads and closes the message boxes it brings up, and finds what its
 ''' ribbon shows on screen.
